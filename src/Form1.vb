@@ -14,7 +14,11 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         dpi_c = dpi.Text
-        ' Empty or non-numeric text throws on this implicit conversion.
+        ' Empty or non-numeric text would throw on this implicit conversion: ask for a number instead.
+        If Not IsNumeric(cm.Text) Then
+            MsgBox("Podaj liczbę centymetrów.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         centimetry_c = cm.Text
         mm.Text = centimetry_c * 10
         palce.Text = 1 / 2.54 * centimetry_c

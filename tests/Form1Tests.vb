@@ -65,7 +65,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ConvertWithEmptyCentimetresThrows()
-        Assert.Throws(Of InvalidCastException)(Sub() Convert("", 96))
+    Public Sub ConvertWithEmptyCentimetresAsksForANumber()
+        Dim asked As Form = Nothing
+        Dim closer As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms
+                                        If open IsNot form Then asked = open
+                                    Next
+                                    If asked IsNot Nothing Then closer.Stop() : asked.Close()
+                                End Sub
+        closer.Start()
+        Convert("", 96)
+        Assert.NotNull(asked)
     End Sub
 End Class
